@@ -24,7 +24,9 @@ Public Class Takepicture
         ' Grows the size by how far the cursor has moved since Sync. For example, 365x195 grabbed
         ' at (800,500) with the cursor now at (830,510) gives 395x205. MinimumSize and MaximumSize
         ' clamp the result. Both corner grips use this, so the top-left corner stays put.
-        Me.Size = AppSize - CurPos + Cursor.Position
+        ' Mono's Form, unlike .NET's, lets Size pass them, so the clamp is done here.
+        Dim NewSize As Size = AppSize - CurPos + Cursor.Position
+        Me.Size = New Size(Math.Min(Math.Max(NewSize.Width, MinimumSize.Width), MaximumSize.Width), Math.Min(Math.Max(NewSize.Height, MinimumSize.Height), MaximumSize.Height))
     End Sub
     ''' <summary>
     ''' Timer2_Tick measures cursor movement from this snapshot, so it must be taken when the grip
