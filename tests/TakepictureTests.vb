@@ -61,7 +61,8 @@ Public Class TakepictureTests
     <Fact>
     Public Sub ClickingTheXClosesTheWindowAndEndsTheProgram()
         Dim shutDown As Boolean
-        Dim settings = Global.BrownEasyTake.My.MySettings.Default
+        'Reading My.Settings hooks its save on exit to My.Application.Shutdown, as in the program.
+        Assert.NotNull(Global.BrownEasyTake.My.MySettings.Default)
         AddHandler Global.BrownEasyTake.My.MyProject.Application.Shutdown, Sub() shutDown = True
         Dim closed As Takepicture = Nothing
         RunProgram(Sub(form)
