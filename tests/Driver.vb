@@ -2,7 +2,8 @@ Imports System.Reflection
 
 'Drives the real program under Xvfb: its own start, its controls' events, the real cursor and its timers.
 Module Driver
-    Public Sub RunProgram(ByVal whenShown As Action(Of Takepicture))
+    'Runs the program to its end and returns the main form it showed.
+    Public Function RunProgram(ByVal whenShown As Action(Of Takepicture)) As Takepicture
         Dim shown As Takepicture = Nothing
         Dim onIdle As EventHandler =
             Sub()
@@ -18,7 +19,8 @@ Module Driver
             RemoveHandler Application.Idle, onIdle
         End Try
         Assert.NotNull(shown)
-    End Sub
+        Return shown
+    End Function
 
     Public Sub Raise(ByVal target As Control, ByVal onEvent As String, ByVal e As EventArgs)
         GetType(Control).GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {e})

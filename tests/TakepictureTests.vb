@@ -64,15 +64,13 @@ Public Class TakepictureTests
         'Reading My.Settings hooks its save on exit to My.Application.Shutdown, as in the program.
         Assert.NotNull(Global.BrownEasyTake.My.MySettings.Default)
         AddHandler Global.BrownEasyTake.My.MyProject.Application.Shutdown, Sub() shutDown = True
-        Dim closed As Takepicture = Nothing
-        RunProgram(Sub(form)
-                       closed = form
-                       Raise(form.Label1, "OnMouseEnter", EventArgs.Empty)
-                       Assert.Equal(Color.DarkRed, form.Label1.ForeColor)
-                       Raise(form.Label1, "OnMouseLeave", EventArgs.Empty)
-                       Assert.Equal(Color.DarkGray, form.Label1.ForeColor)
-                       Raise(form.Label1, "OnClick", EventArgs.Empty)
-                   End Sub)
+        Dim closed As Takepicture = RunProgram(Sub(form)
+                                                   Raise(form.Label1, "OnMouseEnter", EventArgs.Empty)
+                                                   Assert.Equal(Color.DarkRed, form.Label1.ForeColor)
+                                                   Raise(form.Label1, "OnMouseLeave", EventArgs.Empty)
+                                                   Assert.Equal(Color.DarkGray, form.Label1.ForeColor)
+                                                   Raise(form.Label1, "OnClick", EventArgs.Empty)
+                                               End Sub)
         Assert.True(closed.IsDisposed)
         Assert.True(shutDown)
     End Sub
