@@ -20,13 +20,18 @@ Public Class Takepicture
     End Sub
     Dim CurPos As Point
     Dim AppSize As Point
+    Dim AppRight As Integer
+    Dim LeftGrip As Boolean
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         ' Grows the size by how far the cursor has moved since Sync. For example, 365x195 grabbed
         ' at (800,500) with the cursor now at (830,510) gives 395x205. MinimumSize and MaximumSize
-        ' clamp the result. Both corner grips use this, so the top-left corner stays put.
+        ' clamp the result. Both corner grips use this; the bottom-right one keeps the top-left corner
+        ' put, the bottom-left one (LeftGrip) grows the width leftwards and keeps the right edge put.
         ' Mono's Form, unlike .NET's, lets Size pass them, so the clamp is done here.
         Dim NewSize As Size = AppSize - CurPos + Cursor.Position
+        If LeftGrip Then NewSize.Width = AppSize.X + CurPos.X - Cursor.Position.X
         Me.Size = New Size(Math.Min(Math.Max(NewSize.Width, MinimumSize.Width), MaximumSize.Width), Math.Min(Math.Max(NewSize.Height, MinimumSize.Height), MaximumSize.Height))
+        If LeftGrip Then Me.Left = AppRight - Me.Width
     End Sub
     ''' <summary>
     ''' Timer2_Tick measures cursor movement from this snapshot, so it must be taken when the grip
@@ -35,6 +40,7 @@ Public Class Takepicture
     Private Sub Sync()
         CurPos = Cursor.Position
         AppSize = Me.Size
+        AppRight = Me.Right
     End Sub
     ''' <summary>
     ''' Stores where the cursor grabbed the window, so Timer1 moves it without snapping its top-left
@@ -53,6 +59,7 @@ Public Class Takepicture
         SyncMove()
     End Sub
     Private Sub PanelEx2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PanelEx2.MouseDown
+        LeftGrip = False
         Timer2.Start()
         Sync()
     End Sub
@@ -62,6 +69,7 @@ Public Class Takepicture
     End Sub
 
     Private Sub PanelEx3_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PanelEx3.MouseDown
+        LeftGrip = True
         Timer2.Start()
         Sync()
     End Sub

@@ -31,15 +31,19 @@ Public Class TakepictureTests
     Public Sub DraggingACornerGripResizesByTheCursorTravelUntilReleased()
         Using form As New Takepicture()
             form.Show()
+            'The bottom-right grip keeps the left edge put, the bottom-left one the right edge.
             For Each grip As Control In {form.PanelEx2, form.PanelEx3}
                 Cursor.Position = New Point(800, 500)
-                Dim start As Size = form.Size
+                Dim start As Rectangle = form.Bounds
+                Dim resized As Rectangle = If(grip Is form.PanelEx2,
+                    New Rectangle(start.X, start.Y, start.Width - 30, start.Height - 10),
+                    New Rectangle(start.X - 30, start.Y, start.Width + 30, start.Height - 10))
                 Press(grip)
                 MoveCursor(New Size(-30, -10))
-                Assert.Equal(start + New Size(-30, -10), form.Size)
+                Assert.Equal(resized, form.Bounds)
                 Release(grip)
                 MoveCursor(New Size(-20, -20))
-                Assert.Equal(start + New Size(-30, -10), form.Size)
+                Assert.Equal(resized, form.Bounds)
             Next
         End Using
     End Sub
